@@ -7,9 +7,9 @@ Public Class preview
         Dim sr As String
         Dim myFile As FileStream
         Dim myFiler As FileStream
-        Dim isoFile As System.IO.IsolatedStorage.IsolatedStorageFile = System.IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForApplication
+        Dim isoFile As System.IO.IsolatedStorage.IsolatedStorageFile = System.IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForAssembly
 
-        ' Overwrites the previous temp file in the per-user application store.
+        ' Overwrites the previous temp file in the per-user assembly store.
         myFile = isoFile.CreateFile("cyrafentemp.txt")
 
         Using (myFile)

@@ -15,7 +15,7 @@ Public Class serial1
             Dim response As FtpWebResponse = request.GetResponse()
 
             MsgBox("Thank you for buying Cyrafen Pro... Enjoy")
-            Dim serial1 As New serial
+            Dim serial1 As New serial1
             serial1.Close()
             serial1.Close()
             serial1.Close()

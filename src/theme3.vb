@@ -36,7 +36,7 @@ Public Class theme3
         Dim myIsoFile As System.IO.IsolatedStorage.IsolatedStorageFile
         Dim myIsoFileStream As System.IO.IsolatedStorage.IsolatedStorageFileStream
         Dim writeFile As StreamWriter
-        myIsoFile = System.IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForApplication
+        myIsoFile = System.IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForAssembly
 
         ' CreateFile replaces any earlier cyrafentemp.txt. The text is written as UTF-8 and read
         ' back below, so strhtml ends up equal to RichTextBox1.Text.

@@ -152,7 +152,7 @@ Partial Public Class themes
         Dim appStore As IsolatedStorageFile
         Dim iso2 As FileStream
         Dim iso As FileStream
-        appStore = IsolatedStorageFile.GetUserStoreForApplication()
+        appStore = IsolatedStorageFile.GetUserStoreForAssembly()
         ' CreateFile replaces any copy left by an earlier run, so the preview always matches this
         ' click's Home text.
         iso2 = appStore.CreateFile("cyrafentemp.txt")
@@ -205,6 +205,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox1.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -217,6 +218,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox6.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
 
             Catch exp As Exception
 
@@ -230,32 +232,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox7.Text)
                 fileLateForm.Flush()
-
-            Catch exp As Exception
-
-            End Try
-        End If
-
-        If ComboBox1.Text = "Image Gallery" Then
-            Try
-                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
-
-                fileLateForm.Write(RichTextBox10.Text)
-                fileLateForm.Flush()
-
-            Catch exp As Exception
-
-            End Try
-        End If
-
-        If ComboBox1.Text = "About Us" Then
-            Try
-                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
-
-                fileLateForm.Write(RichTextBox13.Text)
-                fileLateForm.Flush()
+                fileLateForm.Close()
 
             Catch exp As Exception
 
@@ -269,6 +246,8 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox10.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
+
             Catch exp As Exception
 
             End Try
@@ -281,6 +260,34 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox13.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
+
+            Catch exp As Exception
+
+            End Try
+        End If
+
+        If ComboBox1.Text = "Contact" Then
+            Try
+                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
+                Dim fileLateForm As StreamWriter = File.CreateText(path)
+
+                fileLateForm.Write(RichTextBox10.Text)
+                fileLateForm.Flush()
+                fileLateForm.Close()
+            Catch exp As Exception
+
+            End Try
+        End If
+
+        If ComboBox1.Text = "Information" Then
+            Try
+                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
+                Dim fileLateForm As StreamWriter = File.CreateText(path)
+
+                fileLateForm.Write(RichTextBox13.Text)
+                fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -295,6 +302,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox1.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -307,6 +315,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox6.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -319,6 +328,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox7.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -330,6 +340,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox10.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -341,6 +352,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox13.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -354,6 +366,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox1.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -366,6 +379,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox6.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -375,8 +389,9 @@ Partial Public Class themes
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox3.Text & ".html"
                 Dim fileLateForm As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox13.Text)
+                fileLateForm.Write(RichTextBox7.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -388,6 +403,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox10.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -399,6 +415,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox13.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -412,6 +429,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox1.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -424,6 +442,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox6.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -435,6 +454,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox7.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -446,6 +466,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox10.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -457,6 +478,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox13.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -470,6 +492,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox1.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -482,6 +505,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox6.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -493,6 +517,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox7.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -504,6 +529,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox10.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try
@@ -515,6 +541,7 @@ Partial Public Class themes
 
                 fileLateForm.Write(RichTextBox13.Text)
                 fileLateForm.Flush()
+                fileLateForm.Close()
             Catch exp As Exception
 
             End Try

@@ -78,9 +78,9 @@ Partial Public Class themes
         RichTextBox27.Text = RichTextBox27.Text + "              "
         RichTextBox27.Text = RichTextBox27.Text + "            </ul>"
         RichTextBox27.Text = RichTextBox27.Text + RichTextBox24.Text
-        ' RichTextBox1 is saved to the per-user application store as UTF-8 and read back whole.
+        ' RichTextBox1 is saved to the per-user assembly store as UTF-8 and read back whole.
         ' CreateFile replaces any earlier cyrafentemp.txt, so only the latest text is kept.
-        Dim userStore As IsolatedStorageFile = IsolatedStorageFile.GetUserStoreForApplication()
+        Dim userStore As IsolatedStorageFile = IsolatedStorageFile.GetUserStoreForAssembly()
         Dim userFile As IsolatedStorageFileStream = userStore.CreateFile("cyrafentemp.txt")
 
         Using userFile
@@ -127,6 +127,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox14.Text & ".html")
                 sw.Write(RichTextBox19.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -135,6 +136,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox14.Text & ".html")
                 sw.Write(RichTextBox27.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -143,6 +145,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox14.Text & ".html")
                 sw.Write(RichTextBox7.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -151,6 +154,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox14.Text & ".html")
                 sw.Write(RichTextBox23.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -159,6 +163,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox14.Text & ".html")
                 sw.Write(RichTextBox13.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -169,6 +174,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox13.Text & ".html")
                 sw.Write(RichTextBox19.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -177,6 +183,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox13.Text & ".html")
                 sw.Write(RichTextBox27.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -185,6 +192,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox13.Text & ".html")
                 sw.Write(RichTextBox7.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -193,6 +201,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox13.Text & ".html")
                 sw.Write(RichTextBox23.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -201,6 +210,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox13.Text & ".html")
                 sw.Write(RichTextBox13.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -209,6 +219,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox12.Text & ".html")
                 sw.Write(RichTextBox19.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -217,6 +228,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox12.Text & ".html")
                 sw.Write(RichTextBox27.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -225,6 +237,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox12.Text & ".html")
                 sw.Write(RichTextBox7.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -233,6 +246,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox12.Text & ".html")
                 sw.Write(RichTextBox23.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -241,6 +255,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox12.Text & ".html")
                 sw.Write(RichTextBox13.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -249,6 +264,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox11.Text & ".html")
                 sw.Write(RichTextBox19.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -257,6 +273,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox11.Text & ".html")
                 sw.Write(RichTextBox27.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -265,6 +282,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox11.Text & ".html")
                 sw.Write(RichTextBox7.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -273,6 +291,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox11.Text & ".html")
                 sw.Write(RichTextBox23.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -281,6 +300,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox11.Text & ".html")
                 sw.Write(RichTextBox13.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -289,6 +309,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox10.Text & ".html")
                 sw.Write(RichTextBox19.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -297,6 +318,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox10.Text & ".html")
                 sw.Write(RichTextBox27.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -305,6 +327,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox10.Text & ".html")
                 sw.Write(RichTextBox7.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -313,6 +336,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox10.Text & ".html")
                 sw.Write(RichTextBox23.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -321,6 +345,7 @@ Partial Public Class themes
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox10.Text & ".html")
                 sw.Write(RichTextBox13.Text)
                 sw.Flush()
+                sw.Close()
             Catch ex As Exception
             End Try
         End If
@@ -331,6 +356,7 @@ Partial Public Class themes
             sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox10.Text & ".html")
             sw.Write(RichTextBox1.Text)
             sw.Flush()
+            sw.Close()
         Catch ex As Exception
         End Try
         ' Opens the confirmation page after all writes, whether or not any of them succeeded.

@@ -66,4 +66,131 @@ Partial Public Class themes
     Private Sub TextBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox3.TextChanged
 
     End Sub
+
+    ''' <summary>
+    ''' The Theme 3 tab's creator: the same page as the theme3 window builds, from this tab's boxes.
+    ''' </summary>
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        RichTextBox39.Text = RichTextBox39.Text + RichTextBox36.Text
+        RichTextBox39.Text = RichTextBox39.Text + "            <ul>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox21.Text & Chr(34) & ">" + TextBox21.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox20.Text & Chr(34) & ">" + TextBox20.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox19.Text & Chr(34) & ">" + TextBox19.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox18.Text & Chr(34) & ">" + TextBox18.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox17.Text & Chr(34) & ">" + TextBox17.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "              "
+        RichTextBox39.Text = RichTextBox39.Text + "            </ul>"
+        RichTextBox39.Text = RichTextBox39.Text + RichTextBox37.Text
+        RichTextBox39.Text = RichTextBox39.Text + "            <ul>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox21.Text & Chr(34) & ">" + TextBox21.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox20.Text & Chr(34) & ">" + TextBox20.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox19.Text & Chr(34) & ">" + TextBox19.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox18.Text & Chr(34) & ">" + TextBox18.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox17.Text & Chr(34) & ">" + TextBox17.Text + "</a></li>"
+        RichTextBox39.Text = RichTextBox39.Text + "              "
+        RichTextBox39.Text = RichTextBox39.Text + "            </ul>"
+        RichTextBox39.Text = RichTextBox39.Text + RichTextBox38.Text
+
+        Dim strhtml As String
+        Dim myIsoFile As System.IO.IsolatedStorage.IsolatedStorageFile
+        Dim myIsoFileStream As System.IO.IsolatedStorage.IsolatedStorageFileStream
+        Dim writeFile As System.IO.StreamWriter
+        myIsoFile = System.IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForAssembly
+
+        myIsoFileStream = myIsoFile.CreateFile("cyrafentemp.txt")
+
+        Using myIsoFileStream
+            Dim myfilestream_encoder As New System.Text.UTF8Encoding()
+            Dim myfilestream_bytes() As Byte = myfilestream_encoder.GetBytes(RichTextBox39.Text.ToCharArray)
+            myIsoFileStream.Write(myfilestream_bytes, 0, myfilestream_bytes.Length)
+            myIsoFileStream.Close()
+        End Using
+
+        Dim filestream = myIsoFile.OpenFile(
+        "cyrafentemp.txt",
+        System.IO.FileMode.Open)
+
+        Using filestream
+            Dim filestream_input = New System.IO.StreamReader(filestream)
+            strhtml = filestream_input.ReadToEnd
+
+        End Using
+
+        Form1.AxDHTMLEdit1.DocumentHTML = "" + strhtml
+
+        If System.IO.Directory.Exists("C:\cyrafen\") = False Then
+            System.IO.Directory.CreateDirectory("C:\cyrafen\")
+        End If
+
+        If System.IO.Directory.Exists("C:\cyrafen\" + TextBox16.Text + "") = False Then
+            System.IO.Directory.CreateDirectory("C:\cyrafen\" + TextBox16.Text + "")
+        Else
+            MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
+        End If
+
+        Try
+            writeFile = System.IO.File.CreateText("c:\cyrafen\" + TextBox16.Text + "\" + TextBox21.Text + ".html")
+            writeFile.Write(RichTextBox39.Text)
+            writeFile.Flush()
+            writeFile.Close()
+
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            writeFile = System.IO.File.CreateText("c:\cyrafen\" + TextBox16.Text + "\" + TextBox20.Text + ".html")
+            writeFile.Write(RichTextBox39.Text)
+            writeFile.Flush()
+            writeFile.Close()
+
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            writeFile = System.IO.File.CreateText("c:\cyrafen\" + TextBox16.Text + "\" + TextBox19.Text + ".html")
+            writeFile.Write(RichTextBox39.Text)
+            writeFile.Flush()
+            writeFile.Close()
+
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            writeFile = System.IO.File.CreateText("c:\cyrafen\" + TextBox16.Text + "\" + TextBox18.Text + ".html")
+            writeFile.Write(RichTextBox39.Text)
+            writeFile.Flush()
+            writeFile.Close()
+
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            writeFile = System.IO.File.CreateText("c:\cyrafen\" + TextBox16.Text + "\" + TextBox17.Text + ".html")
+            writeFile.Write(RichTextBox39.Text)
+            writeFile.Flush()
+            writeFile.Close()
+
+        Catch ex As Exception
+
+        End Try
+
+        Form1.WebBrowser1.Navigate("http://help.cyrafen.example/themecreated.php")
+
+    End Sub
+
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        TabControl1.SelectedTab = TabPage1
+    End Sub
+
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        TabControl1.SelectedTab = TabPage2
+    End Sub
+
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+        theme3.Show()
+    End Sub
 End Class
