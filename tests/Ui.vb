@@ -6,7 +6,7 @@ Imports Xunit
 
 ''' <summary>
 ''' Runs each test on a thread of its own, as the program's UI thread, in a new temporary working
-''' directory, and reads the program's modal messages.
+''' directory, closing its windows at the end, and reads the program's modal messages.
 ''' </summary>
 Module Ui
     ''' <summary>The program's default instances (My.Forms), one set per thread.</summary>
@@ -24,6 +24,10 @@ Module Ui
                                          body()
                                      Catch ex As Exception
                                          failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                     Finally
+                                         For Each window In Application.OpenForms.Cast(Of Form).ToList()
+                                             window.Close()
+                                         Next
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
