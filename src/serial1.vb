@@ -63,4 +63,8 @@ Public Class serial1
         Dim settings As New My.MySettings
         TextBox1.Text = My.Settings.login1
     End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class
