@@ -6,9 +6,8 @@ Imports System.IO
 Public Class theme3
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' Appends to what RichTextBox1 already holds. Nothing here clears it, so each click adds
-        ' another full page to the text.
-        RichTextBox1.Text = RichTextBox1.Text + RichTextBox2.Text
+        ' RichTextBox1 starts again from RichTextBox2, so each click builds one whole page.
+        RichTextBox1.Text = RichTextBox2.Text
         RichTextBox1.Text = RichTextBox1.Text + "            <ul>"
         ' Page names go in verbatim, as the link text and after a leading slash in the href. The
         ' same five-link list is emitted twice, between RichTextBox2, RichTextBox3 and
@@ -68,17 +67,18 @@ Public Class theme3
         End If
 
         ' An empty folder name gives C:\cyrafen\ itself, which already exists, so the message
-        ' appears. The message does not stop the click: pages are still written into the existing
-        ' folder, replacing same-named files.
+        ' appears. The message ends the click, so no page in the existing folder is replaced.
         If System.IO.Directory.Exists("C:\cyrafen\" + TextBox6.Text + "") = False Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\" + TextBox6.Text + "")
         Else
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
+            Exit Sub
         End If
 
 
-        ' Each page has its own Try, so a name that cannot be a file name skips only that page,
-        ' with no message. All five files get the same text, and two equal names write one file.
+        ' Each page has its own Try. A page that cannot be written, such as one whose name cannot
+        ' be a file name, is reported and ends the click. All five files get the same text, and
+        ' two equal names write one file.
         Try
             writeFile = System.IO.File.CreateText("c:\cyrafen\" + TextBox6.Text + "\" + TextBox1.Text + ".html")
             writeFile.Write(RichTextBox1.Text)
@@ -86,7 +86,8 @@ Public Class theme3
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -96,7 +97,8 @@ Public Class theme3
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -106,7 +108,8 @@ Public Class theme3
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -116,7 +119,8 @@ Public Class theme3
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -126,10 +130,11 @@ Public Class theme3
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' Runs whether or not any page was written.
+        ' Runs only when every page was written.
         Form1.WebBrowser1.Navigate("http://help.cyrafen.example/themecreated.php")
 
     End Sub

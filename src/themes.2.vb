@@ -9,11 +9,10 @@ Partial Public Class themes
     ''' Builds five page templates from a shared head (RichTextBox2), a five-link nav menu from
     ''' TextBox1 to TextBox5, a header image from TextBox7 and a per-template tail. It previews the
     ''' Home template, writes the chosen pages into C:\cyrafen\&lt;TextBox6&gt;, then closes this
-    ''' form. Each target box is appended to, not cleared, so any text already in it stays ahead of
-    ''' the new page.
+    ''' form. Each target box starts again from RichTextBox2, so each click builds whole pages.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        RichTextBox1.Text = RichTextBox1.Text & RichTextBox2.Text
+        RichTextBox1.Text = RichTextBox2.Text
 
         ' The nav and image markup is repeated verbatim for each of the five templates, so a
         ' change to the menu or header must be made in all five copies.
@@ -45,7 +44,7 @@ Partial Public Class themes
 
 
         ' Image Gallery template: same head, nav and image, then the RichTextBox5 tail.
-        RichTextBox6.Text = RichTextBox6.Text & RichTextBox2.Text
+        RichTextBox6.Text = RichTextBox2.Text
 
 
         RichTextBox6.Text = RichTextBox6.Text & "        <nav>"
@@ -72,7 +71,7 @@ Partial Public Class themes
 
 
         ' Third template in RichTextBox7, ending with the RichTextBox8 tail.
-        RichTextBox7.Text = RichTextBox7.Text & RichTextBox2.Text
+        RichTextBox7.Text = RichTextBox2.Text
 
 
         RichTextBox7.Text = RichTextBox7.Text & "        <nav>"
@@ -97,7 +96,7 @@ Partial Public Class themes
         RichTextBox7.Text = RichTextBox7.Text & RichTextBox8.Text
 
         ' Template in RichTextBox10, ending with the RichTextBox11 tail.
-        RichTextBox10.Text = RichTextBox10.Text & RichTextBox2.Text
+        RichTextBox10.Text = RichTextBox2.Text
 
 
         RichTextBox10.Text = RichTextBox10.Text & "        <nav>"
@@ -123,7 +122,7 @@ Partial Public Class themes
 
 
         ' Template in RichTextBox13, ending with the RichTextBox14 tail.
-        RichTextBox13.Text = RichTextBox13.Text & RichTextBox2.Text
+        RichTextBox13.Text = RichTextBox2.Text
 
 
         RichTextBox13.Text = RichTextBox13.Text & "        <nav>"
@@ -183,21 +182,22 @@ Partial Public Class themes
             System.IO.Directory.CreateDirectory("C:\cyrafen\")
         End If
         ' An empty TextBox6 resolves to C:\cyrafen\ itself, which exists by now, so it takes the
-        ' message branch. The message does not stop the method: pages are still written into the
-        ' existing folder, and File.CreateText replaces any file with the same name.
+        ' message branch. The message ends the method, so no page in the existing folder is
+        ' replaced.
         If Not System.IO.Directory.Exists("C:\cyrafen\" & TextBox6.Text & "") Then
 
             System.IO.Directory.CreateDirectory("C:\cyrafen\" & TextBox6.Text & "")
 
         Else
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
+            Exit Sub
 
         End If
 
         ' ComboBoxN picks which template is saved as TextBoxN.html. If the combo text matches no
         ' branch, no file is written for that menu entry. An exception here, such as a page name
-        ' with characters not allowed in a file name, is caught and that page is skipped without
-        ' notice.
+        ' with characters not allowed in a file name, is shown and ends the method, and the form
+        ' stays open.
         If ComboBox1.Text = "Home" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
@@ -207,7 +207,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -221,7 +222,8 @@ Partial Public Class themes
                 fileLateForm.Close()
 
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -235,7 +237,8 @@ Partial Public Class themes
                 fileLateForm.Close()
 
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -249,7 +252,8 @@ Partial Public Class themes
                 fileLateForm.Close()
 
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -263,7 +267,8 @@ Partial Public Class themes
                 fileLateForm.Close()
 
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -276,7 +281,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -289,7 +295,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -304,7 +311,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -317,7 +325,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -330,7 +339,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox2.Text = "Contact" Then
@@ -342,7 +352,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox2.Text = "Information" Then
@@ -354,7 +365,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -368,7 +380,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -381,7 +394,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox3.Text = "About Us" Then
@@ -393,7 +407,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox3.Text = "Contact" Then
@@ -405,7 +420,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox3.Text = "Information" Then
@@ -417,7 +433,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -431,7 +448,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -444,7 +462,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox4.Text = "About Us" Then
@@ -456,7 +475,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox4.Text = "Contact" Then
@@ -468,7 +488,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox4.Text = "Information" Then
@@ -480,7 +501,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -494,7 +516,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 
@@ -507,7 +530,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox5.Text = "About Us" Then
@@ -519,7 +543,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox5.Text = "Contact" Then
@@ -531,7 +556,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox5.Text = "Information" Then
@@ -543,7 +569,8 @@ Partial Public Class themes
                 fileLateForm.Flush()
                 fileLateForm.Close()
             Catch exp As Exception
-
+                MsgBox(exp.Message)
+                Exit Sub
             End Try
         End If
 

@@ -15,9 +15,9 @@ Partial Public Class themes
     ''' editor, then writes the chosen pages into C:\cyrafen\ under the TextBox9 folder.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Text is appended to whatever the target box already holds. Each page is assembled in a
+        ' Each target box starts again from its first fragment. Each page is assembled in a
         ' fixed order: first fragment, menu, second fragment, menu, last fragment.
-        RichTextBox19.Text = RichTextBox19.Text + RichTextBox18.Text
+        RichTextBox19.Text = RichTextBox18.Text
         RichTextBox19.Text = RichTextBox19.Text + "            <ul>"
         ' Links run from TextBox14 down to TextBox10, the same boxes that name the saved files.
         ' For example, TextBox14 "index" gives href "/index" and the file index.html.
@@ -40,7 +40,7 @@ Partial Public Class themes
         ' Home and Contact both close with RichTextBox16; only the gallery uses its own closing
         ' fragment, RichTextBox24.
         RichTextBox19.Text = RichTextBox19.Text + RichTextBox16.Text
-        RichTextBox23.Text = RichTextBox23.Text + RichTextBox22.Text
+        RichTextBox23.Text = RichTextBox22.Text
         RichTextBox23.Text = RichTextBox23.Text + "            <ul>"
         RichTextBox23.Text = RichTextBox23.Text + "                <li><A href=" & """" & "/" & TextBox14.Text & """" & ">" & TextBox14.Text & "</a></li>"
         RichTextBox23.Text = RichTextBox23.Text + "                <li><A href=" & """" & "/" & TextBox13.Text & """" & ">" & TextBox13.Text & "</a></li>"
@@ -59,7 +59,7 @@ Partial Public Class themes
         RichTextBox23.Text = RichTextBox23.Text + "              "
         RichTextBox23.Text = RichTextBox23.Text + "            </ul>"
         RichTextBox23.Text = RichTextBox23.Text + RichTextBox16.Text
-        RichTextBox27.Text = RichTextBox27.Text + RichTextBox26.Text
+        RichTextBox27.Text = RichTextBox26.Text
         RichTextBox27.Text = RichTextBox27.Text + "            <ul>"
         RichTextBox27.Text = RichTextBox27.Text + "                <li><A href=" & """" & "/" & TextBox14.Text & """" & ">" & TextBox14.Text & "</a></li>"
         RichTextBox27.Text = RichTextBox27.Text + "                <li><A href=" & """" & "/" & TextBox13.Text & """" & ">" & TextBox13.Text & "</a></li>"
@@ -103,14 +103,14 @@ Partial Public Class themes
         If System.IO.Directory.Exists("C:\cyrafen\") = False Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\")
         End If
-        ' If the folder already exists, only a message is shown and the method goes on. That
-        ' includes an empty TextBox9, where the path is C:\cyrafen\ itself. The pages below are
-        ' then written into that existing folder and replace files of the same name.
+        ' If the folder already exists, a message is shown and the method ends, so no page in it
+        ' is replaced. That includes an empty TextBox9, where the path is C:\cyrafen\ itself.
         If System.IO.Directory.Exists("C:\cyrafen\" & TextBox9.Text & "") = False Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\" & TextBox9.Text & "")
         Else
 
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
+            Exit Sub
         End If
 
 
@@ -121,14 +121,15 @@ Partial Public Class themes
         Dim sw As StreamWriter
         If ComboBox10.Text = "Home" Then
             ' File.CreateText overwrites an existing file of that name. Any exception, such as one
-            ' from a name holding characters not allowed in a path, is caught and dropped, so that
-            ' slot gets no file and no message.
+            ' from a name holding characters not allowed in a path, is shown and ends the method.
             Try
                 sw = File.CreateText("c:\cyrafen\" & TextBox9.Text & "\" & TextBox14.Text & ".html")
                 sw.Write(RichTextBox19.Text)
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox10.Text = "Image Gallery" Then
@@ -138,6 +139,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox10.Text = "About Us" Then
@@ -147,6 +150,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox10.Text = "Contact" Then
@@ -156,6 +161,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox10.Text = "Information" Then
@@ -165,6 +172,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         ' If two name boxes hold the same text, the later slot's write replaces the earlier slot's
@@ -176,6 +185,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox9.Text = "Image Gallery" Then
@@ -185,6 +196,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox9.Text = "About Us" Then
@@ -194,6 +207,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox9.Text = "Contact" Then
@@ -203,6 +218,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox9.Text = "Information" Then
@@ -212,6 +229,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox8.Text = "Home" Then
@@ -221,6 +240,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox8.Text = "Image Gallery" Then
@@ -230,6 +251,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox8.Text = "About Us" Then
@@ -239,6 +262,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox8.Text = "Contact" Then
@@ -248,6 +273,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox8.Text = "Information" Then
@@ -257,6 +284,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox7.Text = "Home" Then
@@ -266,6 +295,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox7.Text = "Image Gallery" Then
@@ -275,6 +306,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox7.Text = "About Us" Then
@@ -284,6 +317,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox7.Text = "Contact" Then
@@ -293,6 +328,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox7.Text = "Information" Then
@@ -302,6 +339,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox6.Text = "Home" Then
@@ -311,6 +350,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox6.Text = "Image Gallery" Then
@@ -320,6 +361,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox6.Text = "About Us" Then
@@ -329,6 +372,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox6.Text = "Contact" Then
@@ -338,6 +383,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         If ComboBox6.Text = "Information" Then
@@ -347,6 +394,8 @@ Partial Public Class themes
                 sw.Flush()
                 sw.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
         ' This write always runs last and replaces the TextBox10 file with RichTextBox1, so
@@ -358,8 +407,10 @@ Partial Public Class themes
             sw.Flush()
             sw.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' Opens the confirmation page after all writes, whether or not any of them succeeded.
+        ' Opens the confirmation page only after every write succeeded.
         Form1.WebBrowser1.Navigate("http://help.sitebuilder.example/themecreated.php")
 
     End Sub

@@ -71,7 +71,7 @@ Partial Public Class themes
     ''' The Theme 3 tab's creator: the same page as the theme3 window builds, from this tab's boxes.
     ''' </summary>
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        RichTextBox39.Text = RichTextBox39.Text + RichTextBox36.Text
+        RichTextBox39.Text = RichTextBox36.Text
         RichTextBox39.Text = RichTextBox39.Text + "            <ul>"
         RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox21.Text & Chr(34) & ">" + TextBox21.Text + "</a></li>"
         RichTextBox39.Text = RichTextBox39.Text + "                <li><A href=" & Chr(34) & "/" & TextBox20.Text & Chr(34) & ">" + TextBox20.Text + "</a></li>"
@@ -126,6 +126,7 @@ Partial Public Class themes
             System.IO.Directory.CreateDirectory("C:\cyrafen\" + TextBox16.Text + "")
         Else
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
+            Exit Sub
         End If
 
         Try
@@ -135,7 +136,8 @@ Partial Public Class themes
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -145,7 +147,8 @@ Partial Public Class themes
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -155,7 +158,8 @@ Partial Public Class themes
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -165,7 +169,8 @@ Partial Public Class themes
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -175,7 +180,8 @@ Partial Public Class themes
             writeFile.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Form1.WebBrowser1.Navigate("http://help.cyrafen.example/themecreated.php")

@@ -132,25 +132,41 @@ Public Class ThemeTests
     End Sub
 
     <Fact>
-    Sub ReusedFolderIsReportedAndABadPageNameIsSkippedSilently()
+    Sub EachCreatorStopsWithAMessageOnAReusedFolderOrAPageThatCannotBeWritten()
         Run(Sub()
-                Forms.Form1.Show()
+                Dim main = Forms.Form1
+                main.Show()
+                Dim themes = Forms.themes
+                themes.Show()
+                themes.Button6.PerformClick()
+                Dim window = Forms.theme3
+                themes.ComboBox1.Text = "Home"
+                themes.ComboBox2.Text = "Contact"
+                themes.ComboBox10.Text = "Home"
+                IO.Directory.CreateDirectory("C:\cyrafen\usedsite")
+                IO.File.WriteAllText("c:\cyrafen\usedsite\Home.html", "old")
                 Dim messages = CloseMessages()
-                For Each news In {"News", "News/Old"}
-                    Dim themes = Forms.themes
-                    themes.Show()
-                    themes.ComboBox1.Text = "Home"
-                    themes.ComboBox2.Text = "Contact"
-                    themes.ComboBox3.Text = "About Us"
-                    themes.TextBox2.Text = news
-                    themes.TextBox7.Text = news & ".png"
-                    themes.Button1.PerformClick()
+
+                For Each creator In {(themes.Button1, themes.TextBox6, themes.TextBox2, "theme1site"),
+                                     (themes.Button2, themes.TextBox9, themes.TextBox10, "theme2site"),
+                                     (themes.Button3, themes.TextBox16, themes.TextBox20, "tabsite"),
+                                     (window.Button1, window.TextBox6, window.TextBox2, "windowsite")}
+                    If TypeOf creator.Item1.Parent Is TabPage Then themes.TabControl1.SelectedTab = creator.Item1.Parent
+                    creator.Item2.Text = "usedsite"
+                    creator.Item1.PerformClick()
+                    Assert.Equal("You have Not entered any folder name or you have entered one with the same name as one used before", messages.Last())
+                    Assert.Equal("old", Page("usedsite", "Home"))
+                    Assert.False(IO.File.Exists("c:\cyrafen\usedsite\Tutorials.html"))
+
+                    creator.Item2.Text = creator.Item4
+                    creator.Item3.Text = "News/Old"
+                    creator.Item1.PerformClick()
+                    Assert.Contains("News/Old", messages.Last())
+                    Assert.Equal(0, Page(creator.Item4, "Home").LastIndexOf("<!DOCTYPE"))
                 Next
-                Assert.Equal({"You have Not entered any folder name or you have entered one with the same name as one used before"}, messages)
-                Assert.Contains("src=News/Old.png ", Page("mywebsite", "Home"))
-                Assert.Contains("src=News/Old.png ", Page("mywebsite", "About"))
-                Assert.Contains("src=News.png ", Page("mywebsite", "News"))
-                Assert.False(IO.Directory.Exists("c:\cyrafen\mywebsite\News"))
+                Assert.Equal(8, messages.Count)
+                Assert.Equal("", main.TextBox1.Text)
+                Assert.False(themes.IsDisposed)
             End Sub)
     End Sub
 End Class
