@@ -1,10 +1,6 @@
-Imports System
 Imports System.IO
 Imports System.IO.IsolatedStorage
-Imports System.IO.Path
-Imports System.EventArgs
-Imports System.Object
-Imports System.Text
+
 Partial Public Class themes
     Inherits System.Windows.Forms.Form
 
