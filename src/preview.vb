@@ -27,7 +27,7 @@ Public Class preview
             sr = readerd.ReadToEnd()
 
         End Using
-        WebBrowser1.DocumentText = "" & sr
+        WebBrowser1.DocumentText = sr
 
         If Not System.IO.Directory.Exists("C:\cyrafen\") Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\")

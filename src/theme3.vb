@@ -43,7 +43,7 @@ Public Class theme3
 
         Using myIsoFileStream
             Dim myfilestream_encoder As New System.Text.UTF8Encoding()
-            Dim myfilestream_bytes() As Byte = myfilestream_encoder.GetBytes(RichTextBox1.Text.ToCharArray)
+            Dim myfilestream_bytes() As Byte = myfilestream_encoder.GetBytes(RichTextBox1.Text)
             myIsoFileStream.Write(myfilestream_bytes, 0, myfilestream_bytes.Length)
             myIsoFileStream.Close()
         End Using
@@ -60,7 +60,7 @@ Public Class theme3
 
         ' The preview is set before any folder or file is created, so it shows even if the writes
         ' fail.
-        Form1.AxDHTMLEdit1.DocumentHTML = "" + strhtml
+        Form1.AxDHTMLEdit1.DocumentHTML = strhtml
 
         If System.IO.Directory.Exists("C:\cyrafen\") = False Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\")
@@ -68,8 +68,8 @@ Public Class theme3
 
         ' An empty folder name gives C:\cyrafen\ itself, which already exists, so the message
         ' appears. The message ends the click, so no page in the existing folder is replaced.
-        If System.IO.Directory.Exists("C:\cyrafen\" + TextBox6.Text + "") = False Then
-            System.IO.Directory.CreateDirectory("C:\cyrafen\" + TextBox6.Text + "")
+        If System.IO.Directory.Exists("C:\cyrafen\" + TextBox6.Text) = False Then
+            System.IO.Directory.CreateDirectory("C:\cyrafen\" + TextBox6.Text)
         Else
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
             Exit Sub

@@ -36,7 +36,7 @@ Partial Public Class themes
 
         ' TextBox7 is inserted as typed, without added quotes, so it must hold a path or URL the
         ' page can load.
-        RichTextBox1.Text = RichTextBox1.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34) & ""
+        RichTextBox1.Text = RichTextBox1.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34)
         RichTextBox1.Text = RichTextBox1.Text & "height=" & Chr(34) & "513" & Chr(34) & ">  "
 
         ' RichTextBox3 supplies the rest of the Home page after the header image.
@@ -63,7 +63,7 @@ Partial Public Class themes
 
         RichTextBox6.Text = RichTextBox6.Text & "<IMG style=" & Chr(34) & "width: 255px; height: 71px;" & Chr(34) & " border=" & Chr(34) & "0" & Chr(34) & " hspace=" & Chr(34) & "0" & Chr(34) & " alt=" & Chr(34) & Chr(34) & " align=" & Chr(34) & "baseline" & Chr(34) & " "
 
-        RichTextBox6.Text = RichTextBox6.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34) & ""
+        RichTextBox6.Text = RichTextBox6.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34)
         RichTextBox6.Text = RichTextBox6.Text & "height=" & Chr(34) & "513" & Chr(34) & ">"
 
 
@@ -90,7 +90,7 @@ Partial Public Class themes
 
         RichTextBox7.Text = RichTextBox7.Text & "<IMG style=" & Chr(34) & "width: 255px; height: 71px;" & Chr(34) & " border=" & Chr(34) & "0" & Chr(34) & " hspace=" & Chr(34) & "0" & Chr(34) & " alt=" & Chr(34) & Chr(34) & " align=" & Chr(34) & "baseline" & Chr(34) & " "
 
-        RichTextBox7.Text = RichTextBox7.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34) & ""
+        RichTextBox7.Text = RichTextBox7.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34)
         RichTextBox7.Text = RichTextBox7.Text & "height=" & Chr(34) & "513" & Chr(34) & ">"
 
         RichTextBox7.Text = RichTextBox7.Text & RichTextBox8.Text
@@ -115,7 +115,7 @@ Partial Public Class themes
 
         RichTextBox10.Text = RichTextBox10.Text & "<IMG style=" & Chr(34) & "width: 255px; height: 71px;" & Chr(34) & " border=" & Chr(34) & "0" & Chr(34) & " hspace=" & Chr(34) & "0" & Chr(34) & " alt=" & Chr(34) & Chr(34) & " align=" & Chr(34) & "baseline" & Chr(34) & " "
 
-        RichTextBox10.Text = RichTextBox10.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34) & ""
+        RichTextBox10.Text = RichTextBox10.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34)
         RichTextBox10.Text = RichTextBox10.Text & "height=" & Chr(34) & "513" & Chr(34) & ">"
 
         RichTextBox10.Text = RichTextBox10.Text & RichTextBox11.Text
@@ -141,7 +141,7 @@ Partial Public Class themes
 
         RichTextBox13.Text = RichTextBox13.Text & "<IMG style=" & Chr(34) & "width: 255px; height: 71px;" & Chr(34) & " border=" & Chr(34) & "0" & Chr(34) & " hspace=" & Chr(34) & "0" & Chr(34) & " alt=" & Chr(34) & Chr(34) & " align=" & Chr(34) & "baseline" & Chr(34) & " "
 
-        RichTextBox13.Text = RichTextBox13.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34) & ""
+        RichTextBox13.Text = RichTextBox13.Text & "src=" & TextBox7.Text & " width=" & Chr(34) & "532" & Chr(34)
         RichTextBox13.Text = RichTextBox13.Text & "height=" & Chr(34) & "513" & Chr(34) & ">"
 
         RichTextBox13.Text = RichTextBox13.Text & RichTextBox14.Text
@@ -160,7 +160,7 @@ Partial Public Class themes
         ' open at that point would block the second open.
         Using (iso2)
             Dim encoder As UTF8Encoding = New UTF8Encoding
-            Dim bytes() As Byte = encoder.GetBytes(RichTextBox1.Text.ToCharArray)
+            Dim bytes() As Byte = encoder.GetBytes(RichTextBox1.Text)
             iso2.Write(bytes, 0, bytes.Length)
             iso2.Close()
         End Using
@@ -174,7 +174,7 @@ Partial Public Class themes
 
         ' The preview is always the Home template (RichTextBox1), whatever page types the combo
         ' boxes select.
-        Form1.AxDHTMLEdit1.DocumentHTML = "" & text2
+        Form1.AxDHTMLEdit1.DocumentHTML = text2
 
         ' The root folder is created first so the site folder below has a parent on the first run.
         If Not System.IO.Directory.Exists("C:\cyrafen\") Then
@@ -184,9 +184,9 @@ Partial Public Class themes
         ' An empty TextBox6 resolves to C:\cyrafen\ itself, which exists by now, so it takes the
         ' message branch. The message ends the method, so no page in the existing folder is
         ' replaced.
-        If Not System.IO.Directory.Exists("C:\cyrafen\" & TextBox6.Text & "") Then
+        If Not System.IO.Directory.Exists("C:\cyrafen\" & TextBox6.Text) Then
 
-            System.IO.Directory.CreateDirectory("C:\cyrafen\" & TextBox6.Text & "")
+            System.IO.Directory.CreateDirectory("C:\cyrafen\" & TextBox6.Text)
 
         Else
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
@@ -578,16 +578,13 @@ Partial Public Class themes
         Form1.WebBrowser1.Navigate("http://help.sitebuilder.example/themecreated.php")
 
         ' Passes the site folder, without a trailing backslash, to the main form.
-        Form1.TextBox1.Text = "c:\cyrafen\" & TextBox6.Text & ""
+        Form1.TextBox1.Text = "c:\cyrafen\" & TextBox6.Text
         Form1.Refresh()
 
         Form1.ListBox1.Refresh()
         Form1.ListView1.Refresh()
         ' Close does not end this Sub. The statements below still run after the form is closed.
         Me.Close()
-        Dim Page1 As AxDHTMLEDLib.AxDHTMLEdit
-
-        Page1 = New AxDHTMLEDLib.AxDHTMLEdit
 
         Try
 

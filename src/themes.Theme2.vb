@@ -81,7 +81,7 @@ Partial Public Class themes
 
         Using userFile
             Dim UTF8Text As New System.Text.UTF8Encoding
-            Dim writeBuffer As Byte() = UTF8Text.GetBytes(RichTextBox1.Text.ToCharArray)
+            Dim writeBuffer As Byte() = UTF8Text.GetBytes(RichTextBox1.Text)
             userFile.Write(writeBuffer, 0, writeBuffer.Length)
             userFile.Close()
         End Using
@@ -95,14 +95,14 @@ Partial Public Class themes
         End Using
         ' The editor gets RichTextBox1 before any folder or page file is created, so it is loaded
         ' even when the writes below fail.
-        Form1.AxDHTMLEdit1.DocumentHTML = "" & sr1
+        Form1.AxDHTMLEdit1.DocumentHTML = sr1
         If System.IO.Directory.Exists("C:\cyrafen\") = False Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\")
         End If
         ' If the folder already exists, a message is shown and the method ends, so no page in it
         ' is replaced. That includes an empty TextBox9, where the path is C:\cyrafen\ itself.
-        If System.IO.Directory.Exists("C:\cyrafen\" & TextBox9.Text & "") = False Then
-            System.IO.Directory.CreateDirectory("C:\cyrafen\" & TextBox9.Text & "")
+        If System.IO.Directory.Exists("C:\cyrafen\" & TextBox9.Text) = False Then
+            System.IO.Directory.CreateDirectory("C:\cyrafen\" & TextBox9.Text)
         Else
 
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")

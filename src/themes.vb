@@ -101,7 +101,7 @@ Partial Public Class themes
 
         Using myIsoFileStream
             Dim myfilestream_encoder As New System.Text.UTF8Encoding()
-            Dim myfilestream_bytes() As Byte = myfilestream_encoder.GetBytes(RichTextBox39.Text.ToCharArray)
+            Dim myfilestream_bytes() As Byte = myfilestream_encoder.GetBytes(RichTextBox39.Text)
             myIsoFileStream.Write(myfilestream_bytes, 0, myfilestream_bytes.Length)
             myIsoFileStream.Close()
         End Using
@@ -116,14 +116,14 @@ Partial Public Class themes
 
         End Using
 
-        Form1.AxDHTMLEdit1.DocumentHTML = "" + strhtml
+        Form1.AxDHTMLEdit1.DocumentHTML = strhtml
 
         If System.IO.Directory.Exists("C:\cyrafen\") = False Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\")
         End If
 
-        If System.IO.Directory.Exists("C:\cyrafen\" + TextBox16.Text + "") = False Then
-            System.IO.Directory.CreateDirectory("C:\cyrafen\" + TextBox16.Text + "")
+        If System.IO.Directory.Exists("C:\cyrafen\" + TextBox16.Text) = False Then
+            System.IO.Directory.CreateDirectory("C:\cyrafen\" + TextBox16.Text)
         Else
             MsgBox("You have Not entered any folder name or you have entered one with the same name as one used before")
             Exit Sub
