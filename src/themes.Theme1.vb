@@ -148,33 +148,33 @@ Partial Public Class themes
 
         ' The Home template goes through cyrafentemp.txt in the user's isolated store. It is
         ' written as UTF-8 and read back, and the result is what the editor shows.
-        Dim appStore As IsolatedStorageFile
-        Dim iso2 As FileStream
-        Dim iso As FileStream
-        appStore = IsolatedStorageFile.GetUserStoreForAssembly()
+        Dim userStore As IsolatedStorageFile
+        Dim writeStream As FileStream
+        Dim readStream As FileStream
+        userStore = IsolatedStorageFile.GetUserStoreForAssembly()
         ' CreateFile replaces any copy left by an earlier run, so the preview always matches this
         ' click's Home text.
-        iso2 = appStore.CreateFile("cyrafentemp.txt")
+        writeStream = userStore.CreateFile("cyrafentemp.txt")
 
         ' The Using block closes the stream before OpenFile reopens the same file. A stream still
         ' open at that point would block the second open.
-        Using (iso2)
+        Using (writeStream)
             Dim encoder As UTF8Encoding = New UTF8Encoding
             Dim bytes() As Byte = encoder.GetBytes(RichTextBox1.Text)
-            iso2.Write(bytes, 0, bytes.Length)
-            iso2.Close()
+            writeStream.Write(bytes, 0, bytes.Length)
+            writeStream.Close()
         End Using
-        iso = appStore.OpenFile("cyrafentemp.txt", FileMode.Open)
-        Dim text2 As String
-        Using (iso)
+        readStream = userStore.OpenFile("cyrafentemp.txt", FileMode.Open)
+        Dim pageText As String
+        Using (readStream)
             ' StreamReader decodes UTF-8 by default, which matches the bytes written above.
-            Dim versionReader As New StreamReader(iso)
-            text2 = versionReader.ReadToEnd
+            Dim reader As New StreamReader(readStream)
+            pageText = reader.ReadToEnd
         End Using
 
         ' The preview is always the Home template (RichTextBox1), whatever page types the combo
         ' boxes select.
-        Form1.AxDHTMLEdit1.DocumentHTML = text2
+        Form1.AxDHTMLEdit1.DocumentHTML = pageText
 
         ' The root folder is created first so the site folder below has a parent on the first run.
         If Not System.IO.Directory.Exists("C:\cyrafen\") Then
@@ -201,11 +201,11 @@ Partial Public Class themes
         If ComboBox1.Text = "Home" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox1.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox1.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -215,11 +215,11 @@ Partial Public Class themes
         If ComboBox1.Text = "Image Gallery" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox6.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox6.Text)
+                writeFile.Flush()
+                writeFile.Close()
 
             Catch exp As Exception
                 MsgBox(exp.Message)
@@ -230,41 +230,11 @@ Partial Public Class themes
         If ComboBox1.Text = "About Us" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox7.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
-
-            Catch exp As Exception
-                MsgBox(exp.Message)
-                Exit Sub
-            End Try
-        End If
-
-        If ComboBox1.Text = "Contact" Then
-            Try
-                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
-
-                fileLateForm.Write(RichTextBox10.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
-
-            Catch exp As Exception
-                MsgBox(exp.Message)
-                Exit Sub
-            End Try
-        End If
-
-        If ComboBox1.Text = "Information" Then
-            Try
-                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
-
-                fileLateForm.Write(RichTextBox13.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox7.Text)
+                writeFile.Flush()
+                writeFile.Close()
 
             Catch exp As Exception
                 MsgBox(exp.Message)
@@ -275,11 +245,12 @@ Partial Public Class themes
         If ComboBox1.Text = "Contact" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox10.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox10.Text)
+                writeFile.Flush()
+                writeFile.Close()
+
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -289,11 +260,40 @@ Partial Public Class themes
         If ComboBox1.Text = "Information" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox13.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox13.Text)
+                writeFile.Flush()
+                writeFile.Close()
+
+            Catch exp As Exception
+                MsgBox(exp.Message)
+                Exit Sub
+            End Try
+        End If
+
+        If ComboBox1.Text = "Contact" Then
+            Try
+                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
+                Dim writeFile As StreamWriter = File.CreateText(path)
+
+                writeFile.Write(RichTextBox10.Text)
+                writeFile.Flush()
+                writeFile.Close()
+            Catch exp As Exception
+                MsgBox(exp.Message)
+                Exit Sub
+            End Try
+        End If
+
+        If ComboBox1.Text = "Information" Then
+            Try
+                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
+                Dim writeFile As StreamWriter = File.CreateText(path)
+
+                writeFile.Write(RichTextBox13.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -305,11 +305,11 @@ Partial Public Class themes
         If ComboBox2.Text = "Home" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox2.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox1.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox1.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -319,11 +319,11 @@ Partial Public Class themes
         If ComboBox2.Text = "Image Gallery" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox2.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox6.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox6.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -333,11 +333,11 @@ Partial Public Class themes
         If ComboBox2.Text = "About Us" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox2.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox7.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox7.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -346,11 +346,11 @@ Partial Public Class themes
         If ComboBox2.Text = "Contact" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox2.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox10.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox10.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -359,11 +359,11 @@ Partial Public Class themes
         If ComboBox2.Text = "Information" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox2.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox13.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox13.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -374,11 +374,11 @@ Partial Public Class themes
         If ComboBox3.Text = "Home" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox3.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox1.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox1.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -388,11 +388,11 @@ Partial Public Class themes
         If ComboBox3.Text = "Image Gallery" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox3.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox6.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox6.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -401,11 +401,11 @@ Partial Public Class themes
         If ComboBox3.Text = "About Us" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox3.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox7.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox7.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -414,11 +414,11 @@ Partial Public Class themes
         If ComboBox3.Text = "Contact" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox3.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox10.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox10.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -427,11 +427,11 @@ Partial Public Class themes
         If ComboBox3.Text = "Information" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox3.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox13.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox13.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -442,11 +442,11 @@ Partial Public Class themes
         If ComboBox4.Text = "Home" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox4.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox1.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox1.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -456,11 +456,11 @@ Partial Public Class themes
         If ComboBox4.Text = "Image Gallery" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox4.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox6.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox6.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -469,11 +469,11 @@ Partial Public Class themes
         If ComboBox4.Text = "About Us" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox4.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox7.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox7.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -482,11 +482,11 @@ Partial Public Class themes
         If ComboBox4.Text = "Contact" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox4.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox10.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox10.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -495,11 +495,11 @@ Partial Public Class themes
         If ComboBox4.Text = "Information" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox4.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox13.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox13.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -510,11 +510,11 @@ Partial Public Class themes
         If ComboBox5.Text = "Home" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox5.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox1.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox1.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -524,11 +524,11 @@ Partial Public Class themes
         If ComboBox5.Text = "Image Gallery" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox5.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox6.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox6.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -537,11 +537,11 @@ Partial Public Class themes
         If ComboBox5.Text = "About Us" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox5.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox7.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox7.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -550,11 +550,11 @@ Partial Public Class themes
         If ComboBox5.Text = "Contact" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox5.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox10.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox10.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
@@ -563,11 +563,11 @@ Partial Public Class themes
         If ComboBox5.Text = "Information" Then
             Try
                 Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox5.Text & ".html"
-                Dim fileLateForm As StreamWriter = File.CreateText(path)
+                Dim writeFile As StreamWriter = File.CreateText(path)
 
-                fileLateForm.Write(RichTextBox13.Text)
-                fileLateForm.Flush()
-                fileLateForm.Close()
+                writeFile.Write(RichTextBox13.Text)
+                writeFile.Flush()
+                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub

@@ -80,22 +80,22 @@ Partial Public Class themes
         Dim userFile As IsolatedStorageFileStream = userStore.CreateFile("cyrafentemp.txt")
 
         Using userFile
-            Dim UTF8Text As New System.Text.UTF8Encoding
-            Dim writeBuffer As Byte() = UTF8Text.GetBytes(RichTextBox1.Text)
+            Dim encoder As New System.Text.UTF8Encoding
+            Dim writeBuffer As Byte() = encoder.GetBytes(RichTextBox1.Text)
             userFile.Write(writeBuffer, 0, writeBuffer.Length)
             userFile.Close()
         End Using
 
-        Dim userFile1 As IsolatedStorageFileStream = userStore.OpenFile("cyrafentemp.txt", FileMode.Open)
-        Dim sr1 As String
+        Dim readStream As IsolatedStorageFileStream = userStore.OpenFile("cyrafentemp.txt", FileMode.Open)
+        Dim pageText As String
 
-        Using userFile1
-            Dim sr As StreamReader = New StreamReader(userFile1)
-            sr1 = sr.ReadToEnd()
+        Using readStream
+            Dim reader As StreamReader = New StreamReader(readStream)
+            pageText = reader.ReadToEnd()
         End Using
         ' The editor gets RichTextBox1 before any folder or page file is created, so it is loaded
         ' even when the writes below fail.
-        Form1.AxDHTMLEdit1.DocumentHTML = sr1
+        Form1.AxDHTMLEdit1.DocumentHTML = pageText
         If System.IO.Directory.Exists("C:\cyrafen\") = False Then
             System.IO.Directory.CreateDirectory("C:\cyrafen\")
         End If
