@@ -250,36 +250,6 @@ Partial Public Class themes
                 writeFile.Write(RichTextBox10.Text)
                 writeFile.Flush()
                 writeFile.Close()
-
-            Catch exp As Exception
-                MsgBox(exp.Message)
-                Exit Sub
-            End Try
-        End If
-
-        If ComboBox1.Text = "Information" Then
-            Try
-                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim writeFile As StreamWriter = File.CreateText(path)
-
-                writeFile.Write(RichTextBox13.Text)
-                writeFile.Flush()
-                writeFile.Close()
-
-            Catch exp As Exception
-                MsgBox(exp.Message)
-                Exit Sub
-            End Try
-        End If
-
-        If ComboBox1.Text = "Contact" Then
-            Try
-                Dim path As String = "c:\cyrafen\" & TextBox6.Text & "\" & TextBox1.Text & ".html"
-                Dim writeFile As StreamWriter = File.CreateText(path)
-
-                writeFile.Write(RichTextBox10.Text)
-                writeFile.Flush()
-                writeFile.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
                 Exit Sub
